@@ -528,6 +528,7 @@ Module Module1
     ''' drawn number, because the draw holds no duplicates.
     ''' </summary>
     Function Comparation() As Integer
+        Dim before As String = equally
         If maxnum = 49 Then
             If Num = simvol1 Then equally = equally + 1
             If Num = simvol2 Then equally = equally + 1
@@ -553,6 +554,9 @@ Module Module1
             If Num = simvol4 Then equally = equally + 1
             If Num = simvol5 Then equally = equally + 1
         End If
+        ' Only the call that raises the running total moves a counter or shows the jackpot box,
+        ' so a total is counted once on the call where it is reached.
+        If equally = before Then Exit Function
         ' Chisla is compared with the running total. When the two are equal, the jackpot box is
         ' shown.
         If equally = Chisla Then MsgBox("ДЖАКПОТ !", MsgBoxStyle.Information, "ТОТО")
