@@ -16,8 +16,8 @@ Module Module1
     Public simvol5 As String
     Public simvol6 As String
     ''' <summary>
-    ''' Win3 to Win6 count how often the running match total reached 3, 4, 5 or 6. EraseShet sets
-    ''' them back to 0.
+    ''' Win3 to Win6 count the draws whose match total was 3, 4, 5 or 6. EraseShet sets them back
+    ''' to 0.
     ''' </summary>
     Public Win3 As String = 0
     Public Win4 As String = 0
@@ -555,7 +555,8 @@ Module Module1
             If Num = simvol5 Then equally = equally + 1
         End If
         ' Only the call that raises the running total moves a counter or shows the jackpot box,
-        ' so a total is counted once on the call where it is reached.
+        ' so a total is counted once on the call where it is reached. A higher total takes the
+        ' draw back from the counter below it, so each draw counts once, under its final total.
         If equally = before Then Exit Function
         ' Chisla is compared with the running total. When the two are equal, the jackpot box is
         ' shown.
@@ -566,14 +567,17 @@ Module Module1
         End If
         If equally = 4 Then
             Win4 = Win4 + 1
+            Win3 = Win3 - 1
             Call CountWins()
         End If
         If equally = 5 Then
             Win5 = Win5 + 1
+            Win4 = Win4 - 1
             Call CountWins()
         End If
         If equally = 6 Then
             Win6 = Win6 + 1
+            Win5 = Win5 - 1
             Call CountWins()
         End If
     End Function

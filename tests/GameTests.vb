@@ -87,6 +87,10 @@ Public Class GameTests
         Assert.Equal("3", equally)
         Assert.Equal({"1", "0"}, {Win3, Win4})
         Assert.Equal("1", F.ToolStripStatusLabel3.Text)
+        ' A draw with four hits counts as one 4-hit win, not also as a 3-hit win.
+        simvol4 = 4
+        SelectN()
+        Assert.Equal({"1", "1"}, {Win3, Win4})
     End Sub
 
     <Fact>
