@@ -7,7 +7,6 @@ Module Module1
 
     Public CountNumbers As String
     Public equally As String
-    Public N1 As String
     Public N2 As String
     Public simvol1 As String
     Public simvol2 As String
@@ -407,9 +406,8 @@ Module Module1
         ' until Exit For. The bound of 49 is never reached.
         For i = 1 To 49
             i = i - 1
-            ' TimeString has the form HH:mm:ss. Characters 6 and 7 are the two seconds digits, so
-            ' N2 is the last digit of the seconds, 0 to 9.
-            N1 = Val(TimeString(6))
+            ' TimeString has the form HH:mm:ss. Character 7 is the last digit of the seconds, so N2
+            ' runs from 0 to 9.
             N2 = Val(TimeString(7))
             ' Rnd(1) returns a value in [0, 1), so the result runs from N2 to maxnum - 1 + N2.
             ' Example: with maxnum 49, N2 7 and Rnd 0.5, the result is Int(24.5 + 7) = 31.
@@ -433,7 +431,6 @@ Module Module1
         Dim i As Integer
         For i = 1 To 49
             i = i - 1
-            N1 = Val(TimeString(6))
             N2 = Val(TimeString(7))
             simvol2 = CInt(Int(maxnum * Rnd(1) + N2))
             ' simvol1 <> simvol2 compares text. This works because both values come from integers
@@ -454,7 +451,6 @@ Module Module1
         Dim i As Integer
         For i = 1 To 49
             i = i - 1
-            N1 = Val(TimeString(6))
             N2 = Val(TimeString(7))
             simvol3 = CInt(Int(maxnum * Rnd(1) + N2))
             If simvol3 <> 0 And CDbl(simvol3) <= CDbl(maxnum) And simvol3 <> simvol1 And simvol3 <> simvol2 Then
@@ -473,7 +469,6 @@ Module Module1
         Dim i As Integer
         For i = 1 To 49
             i = i - 1
-            N1 = Val(TimeString(6))
             N2 = Val(TimeString(7))
             simvol4 = CInt(Int(maxnum * Rnd(1) + N2))
             If simvol4 <> 0 And CDbl(simvol4) <= CDbl(maxnum) And simvol4 <> simvol1 And simvol4 <> simvol2 And simvol4 <> simvol3 Then
@@ -492,7 +487,6 @@ Module Module1
         Dim i As Integer
         For i = 1 To 49
             i = i - 1
-            N1 = Val(TimeString(6))
             N2 = Val(TimeString(7))
             simvol5 = CInt(Int(maxnum * Rnd(1) + N2))
             If simvol5 <> 0 And CDbl(simvol5) <= CDbl(maxnum) And simvol5 <> simvol1 And simvol5 <> simvol2 And simvol5 <> simvol3 And simvol5 <> simvol4 Then
@@ -512,7 +506,6 @@ Module Module1
         Dim i As Integer
         For i = 1 To 49
             i = i - 1
-            N1 = Val(TimeString(6))
             N2 = Val(TimeString(7))
             simvol6 = CInt(Int(maxnum * Rnd(1) + N2))
             If simvol6 <> 0 And CDbl(simvol6) <= CDbl(maxnum) And simvol6 <> simvol1 And simvol6 <> simvol2 And simvol6 <> simvol3 And simvol6 <> simvol4 And simvol6 <> simvol5 Then
